@@ -1,0 +1,36 @@
+Public Class Presentacion
+
+    Public Sub Cargalo()
+
+        Try
+
+            For i = 0 To 1000000
+
+                Me.Label1.Text = i.ToString
+
+                System.Threading.Thread.Sleep(5)
+
+            Next
+
+            Me.Hide()
+            Form1.Show()
+
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+    Private Sub Presentacion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Me.CenterToScreen()
+
+        ' A separate thread lets Load return, so the splash stays visible while the label counts,
+        ' about five milliseconds per step.
+        Dim Hilo As New System.Threading.Thread(AddressOf Cargalo)
+
+        Hilo.Start()
+
+    End Sub
+
+End Class
