@@ -1,0 +1,18 @@
+Imports Numeros_Romanos
+Imports Xunit
+
+Public Class ConversionTests
+
+    <Fact>
+    Public Sub ConvierteSegunLasReglas()
+        Using Ventana As New Form1
+            Assert.Equal("MCMXCIV", Ventana.CalculaNumeroRomano(1994))
+            Assert.Equal("IV IX XL XC CD CM", String.Join(" ", Ventana.DevuelveNumeros(1, 4), Ventana.DevuelveNumeros(1, 9),
+                Ventana.DevuelveNumeros(2, 4), Ventana.DevuelveNumeros(2, 9), Ventana.DevuelveNumeros(3, 4), Ventana.DevuelveNumeros(3, 9)))
+            Assert.Equal("MMIX", Ventana.CalculaNumeroRomano(2009))
+            Assert.Equal(New String("M"c, 12) & "CCCXLV", Ventana.CalculaNumeroRomano(12345))
+            Assert.Equal("", Ventana.DevuelveNumeros(5, 3))
+        End Using
+    End Sub
+
+End Class
