@@ -2,6 +2,11 @@ Imports System.Text
 
 Public Class Form1
 
+    Private Sub Consultar_Click(sender As Object, e As EventArgs) Handles Consultar.Click
+
+        Dim Numero As Integer
+        ResultadoTexto.Text = If(Integer.TryParse(InputNumero.Text, Numero) AndAlso Numero > 0, CalculaNumeroRomano(Numero), "")
+    End Sub
 
     ''' <summary>
     ''' Converts digit by digit from the decimal string: 1994 gives M, CM, XC, IV, so MCMXCIV.

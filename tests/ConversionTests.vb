@@ -15,4 +15,17 @@ Public Class ConversionTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ConsultarMuestraElNumeroRomano()
+        Using Ventana As New Form1
+            Ventana.Show()
+            Ventana.InputNumero.Text = "1994"
+            Ventana.Consultar.PerformClick()
+            Assert.Equal("MCMXCIV", Ventana.ResultadoTexto.Text)
+            Ventana.InputNumero.Text = ""
+            Ventana.Consultar.PerformClick()
+            Assert.Equal("", Ventana.ResultadoTexto.Text)
+        End Using
+    End Sub
+
 End Class
