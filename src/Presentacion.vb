@@ -29,6 +29,7 @@ Public Class Presentacion
         ' about five milliseconds per step.
         Dim Hilo As New System.Threading.Thread(AddressOf Cargalo)
 
+        Hilo.IsBackground = True
         Hilo.Start()
 
     End Sub

@@ -1,7 +1,7 @@
 Imports Numeros_Romanos
 Imports Xunit
 
-Public Class ConversionTests
+Public Class NumerosRomanosTests
 
     <Fact>
     Public Sub ConvierteSegunLasReglas()
@@ -25,6 +25,19 @@ Public Class ConversionTests
             Ventana.InputNumero.Text = ""
             Ventana.Consultar.PerformClick()
             Assert.Equal("", Ventana.ResultadoTexto.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PresentacionCuentaEnSuEtiqueta()
+        Using Splash As New Presentacion
+            Splash.Show()
+            Dim Limite = Date.Now.AddSeconds(5)
+            Do While Val(Splash.Label1.Text) = 0 AndAlso Date.Now < Limite
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.True(Val(Splash.Label1.Text) > 0)
         End Using
     End Sub
 
