@@ -6,14 +6,16 @@ Public Class Presentacion
 
             For i = 0 To 1000000
 
-                Me.Label1.Text = i.ToString
+                Me.Invoke(Sub(Cuenta As String) Me.Label1.Text = Cuenta, i.ToString)
 
                 System.Threading.Thread.Sleep(5)
 
             Next
 
-            Me.Hide()
-            Form1.Show()
+            Me.Invoke(Sub()
+                          Me.Hide()
+                          Form1.Show()
+                      End Sub)
 
         Catch ex As Exception
 

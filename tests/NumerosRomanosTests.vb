@@ -31,6 +31,8 @@ Public Class NumerosRomanosTests
     <Fact>
     Public Sub PresentacionCuentaEnSuEtiqueta()
         Using Splash As New Presentacion
+            Dim HiloDelTexto As Integer
+            AddHandler Splash.Label1.TextChanged, Sub() HiloDelTexto = Threading.Thread.CurrentThread.ManagedThreadId
             Splash.Show()
             Dim Limite = Date.Now.AddSeconds(5)
             Do While Val(Splash.Label1.Text) = 0 AndAlso Date.Now < Limite
@@ -38,6 +40,7 @@ Public Class NumerosRomanosTests
                 Threading.Thread.Sleep(20)
             Loop
             Assert.True(Val(Splash.Label1.Text) > 0)
+            Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, HiloDelTexto)
         End Using
     End Sub
 
