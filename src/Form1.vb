@@ -15,32 +15,32 @@ Public Class Form1
     Public Function CalculaNumeroRomano(ByVal ElNumero As Integer) As String
 
         Dim Resultado As New StringBuilder
-        Dim DosCifras As String = ElNumero.ToString
-        Dim TresCifras As Integer
+        Dim Cifras As String = ElNumero.ToString
+        Dim Centenas As Integer
         Dim Miles As Integer
         Dim Decenas As Integer
 
-        If DosCifras.Length > 2 Then
+        If Cifras.Length > 2 Then
 
-            TresCifras = CInt(DosCifras.Substring(DosCifras.Length - 3, 1))
+            Centenas = CInt(Cifras.Substring(Cifras.Length - 3, 1))
         End If
 
-        If DosCifras.Length > 3 Then
+        If Cifras.Length > 3 Then
 
             ' Every digit before the last three counts as thousands, so 12345 yields twelve M
             ' followed by CCCXLV.
-            Miles = CInt(DosCifras.Substring(0, DosCifras.Length - 3))
+            Miles = CInt(Cifras.Substring(0, Cifras.Length - 3))
         End If
 
-        If DosCifras.Length > 1 Then
+        If Cifras.Length > 1 Then
 
-            Decenas = CInt(DosCifras.Substring(DosCifras.Length - 2, 1))
+            Decenas = CInt(Cifras.Substring(Cifras.Length - 2, 1))
         End If
 
         Resultado.Append(DevuelveNumeros(4, Miles))
-        Resultado.Append(DevuelveNumeros(3, TresCifras))
+        Resultado.Append(DevuelveNumeros(3, Centenas))
         Resultado.Append(DevuelveNumeros(2, Decenas))
-        Resultado.Append(DevuelveNumeros(1, CInt(DosCifras.Substring(DosCifras.Length - 1))))
+        Resultado.Append(DevuelveNumeros(1, CInt(Cifras.Substring(Cifras.Length - 1))))
 
         Return Resultado.ToString
     End Function
